@@ -420,7 +420,7 @@ Namespace ASP
             __ctrl.TemplateControl = Me
             __ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control230))
             __ctrl.ID = "updDisplayEnteredBatch"
-            CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
+            'CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
             Return __ctrl
         End Function
 

@@ -14,7 +14,7 @@ Partial Public Class pharmacystore_grn_aspx
         ctrl.TemplateControl = Me
         ctrl.ID = "divTemporaryGRN"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "LGBorder")
-        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 50%; overflow: hidden; height: auto; position: absolute; top: 30%; margin-left: 30%;display:none;height:46%;padding:1em; ")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 50%; overflow: hidden; position: absolute; top: 30%; margin-left: 30%;display:none;height:46%;padding:1em; ")
         Dim closeButton As System.Web.UI.WebControls.ImageButton
         Dim repeater As System.Web.UI.WebControls.Repeater
         Dim loadButton, refreshButton As System.Web.UI.WebControls.Button

@@ -31,7 +31,7 @@ Partial Public Class pharmacystore_grn_aspx
     Private Function __BuildControl__control55() As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "PrehiditemCode"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control55)
         Return ctrl
@@ -133,7 +133,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidSlno"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control61)
         Return ctrl
@@ -230,7 +230,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBatchNo"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control64)
         Return ctrl
@@ -262,7 +262,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidItcSlno"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control65)
         Return ctrl
@@ -294,7 +294,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidItcFlag"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control66)
         Return ctrl
@@ -326,7 +326,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPdcType"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control67)
         Return ctrl
@@ -358,7 +358,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBatchRequired"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control68)
         Return ctrl
@@ -390,7 +390,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnmedstock"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control69)
         Return ctrl
@@ -422,7 +422,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidBSaved"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control70)
         Return ctrl
@@ -454,7 +454,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidQtyEdit"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control71)
         Return ctrl
@@ -518,7 +518,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidExpDate"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control73)
         Return ctrl
@@ -582,7 +582,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidQtyUnit"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control75)
         Return ctrl
@@ -646,7 +646,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidQty"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control77)
         Return ctrl
@@ -678,7 +678,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidTempPOQty"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control78)
         Return ctrl
@@ -710,7 +710,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "HidTempPoQtyUnit"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control79)
         Return ctrl
@@ -742,7 +742,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "HidTempPoFreeQty"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control80)
         Return ctrl
@@ -774,7 +774,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "HidTempPoFreeQtyUnit"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control81)
         Return ctrl
@@ -806,7 +806,7 @@ Partial Public Class pharmacystore_grn_aspx
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
-        ctrl.SetAttribute("type", "hidden")
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "HidActualQty"
         AddHandler ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control82)
         Return ctrl

@@ -1,6 +1,6 @@
 Namespace ASP
     Partial Public Class pharmacystore_grn_aspx
-        Inherits Global.PharmacyStore_GRN
+        Inherits Global.PharmacyStore_GRN : Implements System.Web.SessionState.IRequiresSessionState
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
