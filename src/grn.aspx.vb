@@ -377,8 +377,10 @@ Partial Public Class PharmacyStore_GRN
         ScriptManager.RegisterStartupScript(Me, GetType(Page), "message", "ShowMessage('" & HttpUtility.JavaScriptStringEncode(text) & "');", True)
     End Sub
 
+    ''' <summary>Shows or hides a popup that its markup hides with display: none.</summary>
     Private Shared Sub ShowDiv(ByVal div As HtmlGenericControl, ByVal show As Boolean)
-        If show Then div.Style.Remove("display") Else div.Style("display") = "none"
+        Dim style As String = div.Attributes("style").Replace("display: none;", "").Replace("display:none;", "").Trim()
+        div.Attributes("style") = If(show, style, style & " display: none;")
     End Sub
 
     ' ---------- the database ----------

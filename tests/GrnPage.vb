@@ -1,5 +1,6 @@
 Imports System.Net
 Imports System.Net.Http
+Imports System.Text.Json
 Imports System.Text.RegularExpressions
 
 ''' <summary>
@@ -106,5 +107,90 @@ Public Class GrnPage
         Dim body As String = response.Content.ReadAsStringAsync().Result
         If Not response.IsSuccessStatusCode Then Throw New HttpRequestException(CInt(response.StatusCode) & ": " & body)
         Return body
+    End Function
+
+    ''' <summary>The posted names of the buttons (image or submit) with the given id, in page order.</summary>
+    Public Function Buttons(ByVal id As String) As List(Of String)
+        Return Regex.Matches(Html, "name=""([^""]*)""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).Where(Function(n) n = id OrElse n.EndsWith("$" & id)).ToList()
+    End Function
+
+    ''' <summary>The messages the server gave the page's script to show.</summary>
+    Public Function Messages() As List(Of String)
+        Return Regex.Matches(Html.Substring(Html.IndexOf("<body>")), "ShowMessage\('([^']*)'\)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+    End Function
+
+    ''' <summary>The values of the named field in every repeater row that has one.</summary>
+    Public Function Column(ByVal id As String) As List(Of String)
+        Return Fields.Where(Function(pair) pair.Key.EndsWith("$" & id)).Select(Function(pair) pair.Value).ToList()
+    End Function
+
+    Public Function Rows(ByVal method As String, ByVal json As String) As List(Of JsonElement)
+        Return JsonDocument.Parse(CallMethod(method, json)).RootElement.GetProperty("d").EnumerateArray().ToList()
+    End Function
+
+    ''' <summary>Chooses the supplier as the page's script does with the first one the page's method offers.</summary>
+    Public Sub ChooseSupplier(ByVal prefix As String)
+        Dim row As JsonElement = Rows("GetSuppliers", "{""prefix"":""" & prefix & """}")(0)
+        Me("txtSupplierName") = row.GetProperty("SUC_NAME").GetString()
+        Me("hidSupplierName") = row.GetProperty("SUC_NAME").GetString()
+        Me("hidSupplierCode") = row.GetProperty("SU_CODE").ToString()
+        Me("hidIGSTsupplier") = row.GetProperty("SUC_IGST").GetString()
+        Me("hidSupplierGSTtin") = row.GetProperty("SUC_GSTIN").GetString()
+    End Sub
+
+    Public Function WithSupplier(ByVal prefix As String) As GrnPage
+        ChooseSupplier(prefix)
+        Return Me
+    End Function
+
+    ''' <summary>Chooses an item in the item entry row as the page's script does, then adds the row.</summary>
+    Public Sub AddItem(ByVal prefix As String)
+        Dim row As JsonElement = Rows("GetItems", "{""prefix"":""" & prefix & """,""byCode"":false}")(0)
+        For Each pair As String() In {
+                New String() {"txtFitemName", "ITC_DESC"}, New String() {"hidFitemName", "ITC_DESC"}, New String() {"hidFItemAlias", "ITC_ALIAS"},
+                New String() {"txtFitemCode", "ITC_ALIAS"}, New String() {"hidFitemCode", "IT_CODE"}, New String() {"hidFPrate", "ITN_PRATE"},
+                New String() {"hidFMRP", "ITN_MRP"}, New String() {"hidFOrgMRP", "ITN_MRP"}, New String() {"hidFBatchRequired", "ITC_BATCHREQ"},
+                New String() {"hidFStripQty", "ITN_STRIPQTY"}, New String() {"hidFPackQty", "ITN_PACKQTY"}, New String() {"txtHsnCode", "ITC_HSNCODE"},
+                New String() {"txtUnit", "ITC_UNIT"}, New String() {"hidFCessPer", "ITN_CESSPER"}, New String() {"txtFtaxTypeName", "TXC_NAME"},
+                New String() {"hidFtaxTypeCode", "TX_CODE"}, New String() {"hidFPurTaxPer", "TXN_PURTAXPER"}, New String() {"hidFSaleTaxPer", "TXN_SALETAXPER"},
+                New String() {"hidFCGSTRatio", "TXN_CGSTRATIO"}, New String() {"hidFSGSTRatio", "TXN_SGSTRATIO"}, New String() {"hidFMrpTaxPer", "TXN_MRPTAXPER"},
+                New String() {"hidFAlias", "TXC_ALIAS"}, New String() {"hidFFreeQtyTaxRequired", "TXC_TAXREQUIRED"}}
+            Me(pair(0)) = row.GetProperty(pair(1)).ToString()
+        Next
+        ClickImage(Buttons("imgAdd")(0))
+    End Sub
+
+    ''' <summary>Fills the batch entry row of the open batch popup and adds the batch.</summary>
+    Public Sub AddBatch(ByVal batchNo As String, ByVal unit As String, ByVal quantity As String, ByVal rate As String, Optional ByVal discountPercent As String = "", Optional ByVal freeQuantity As String = "")
+        Me("txtFbatchNo") = batchNo
+        Me("txtFexpDate") = "31/12/2028"
+        Me("DRPFqtyUnit") = unit
+        Me("txtFqty") = quantity
+        Me("txtFfreeQty") = freeQuantity
+        Me("txtFrate") = rate
+        Me("txtFdisPer") = discountPercent
+        Me("txtFdisAmt") = ""
+        ClickImage(Buttons("imgAdd").First(Function(n) n.StartsWith("rptPOPUPGrnBatches")))
+    End Sub
+
+    ''' <summary>A new GRN of one item with one batch, ready to save.</summary>
+    Public Shared Function WithOneItem(ByVal invoice As String, Optional ByVal item As String = "Para", Optional ByVal freeQuantity As String = "") As GrnPage
+        Dim page As New GrnPage()
+        page.ChooseSupplier("Med")
+        page("txtInvoiceNo") = invoice
+        page("txtBillAmount") = "100"
+        page.AddItem(item)
+        page.ClickImage(page.Buttons("ImgBtnAddBatch")(0))
+        page.AddBatch("B" & invoice.GetHashCode().ToString("X"), "N", "10", "8.5", freeQuantity:=freeQuantity)
+        page.PostBack("BTNselectBatches")
+        Return page
+    End Function
+
+    ''' <summary>Opens a written GRN as the page does for editmode.</summary>
+    Public Shared Function Reopen(ByVal slno As String) As GrnPage
+        Dim page As New GrnPage("?editmode=" & slno)
+        page("hdnEditMode") = slno
+        page.Click("BTNforRetreiveData")
+        Return page
     End Function
 End Class
