@@ -278,6 +278,8 @@ Partial Public Class PharmacyStore_GRN
     Protected Sub Page_PreRender(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PreRender
         DivOfferItem.Visible = hidSupplierCode.Value <> ""
         btnTc.Disabled = hidSupplierCode.Value = ""
+        ' A removed attribute does not outlive the request, so the disabled state is set on every one.
+        BTNConvert.Disabled = hdnGRNapproved.Value <> "S"
         lblCGSTmain.Text = If(chkGstInterState.Checked, "IGST", "CGST")
     End Sub
 
@@ -1730,7 +1732,6 @@ Partial Public Class PharmacyStore_GRN
         txtCashDicountAmount.Value = Amount(CDec(header("PUN_CASHDISAMT")))
         lblCancel.InnerText = If(CStr(header("PUC_STATUS")) = "C", "Deleted: " & CStr(header("PUC_CANCELREASON")), "")
         hdnGRNapproved.Value = CStr(header("PUC_STATUS"))
-        BTNConvert.Disabled = CStr(header("PUC_STATUS")) <> "S"
 
         Dim items As New Dictionary(Of Integer, GrnItems)
         For Each row As DataRow In GetTable("SELECT * FROM GRNITEM WHERE PUC_SLNO = @p0 ORDER BY ITN_LINE", slno).Rows
@@ -1808,14 +1809,13 @@ Partial Public Class PharmacyStore_GRN
         NewGrn()
         For Each field As HtmlInputControl In {txtDocNo, txtSupplierName, hidSupplierName, hidSupplierCode, hidIGSTsupplier, hidSupplierGSTtin, hdnPendPO, hdnPendTempGRN,
                 txtManufacturerName, hidManufacturerName, hidManufacturerCode, txtBillDate, txtInvoiceNo, hidInvoiceNo, txtPaymentDate, txtBillAmount,
-                txtCashDicountPer, txtCashDicountAmount, hdnPucSlNo, hdnHeldPucSlNo, hdnEditMode, hdnMarkedPOs, hidFromPO}
+                txtCashDicountPer, txtCashDicountAmount, hdnPucSlNo, hdnHeldPucSlNo, hdnEditMode, hdnMarkedPOs, hidFromPO, hdnGRNapproved}
             field.Value = ""
         Next
         txtDescription.Value = ""
         chkCess.Checked = False
         chkGstInterState.Checked = False
         lblCancel.InnerText = ""
-        BTNConvert.Disabled = True
         BindGrnItems()
         ShowEnteredBatches("")
     End Sub

@@ -97,6 +97,8 @@ Public Class SaveTests
         page.PostBack("BTNConvert")
         Assert.Equal({"Save the GRN first."}, page.Messages())
         Saved(page)
+        page.Click("BTNbatchReset")
+        Assert.DoesNotContain("disabled", Regex.Match(page.Html, "<input name=""BTNConvert""[^>]*>").Value)
         page.PostBack("BTNConvert")
         Assert.Equal("H1", page("ddlHospital"))
         page.Click("BtsSaveDirectStoreIssue", "Save")
