@@ -733,7 +733,6 @@ Partial Public Class PharmacyStore_GRN
         batch.BatchCess = Amount(cess)
         batch.OtherChargesCalculated = Amount(other)
         batch.CalculatedValue = Amount(taxable + cgst + sgst + cess + other)
-        batch.StockVal = CDbl(taxable + cgst + sgst + cess + other)
     End Sub
 
     Private Shared Function Taxable(ByVal batch As BatchListWithOtherCharges) As Decimal
@@ -809,23 +808,19 @@ Partial Public Class PharmacyStore_GRN
     Protected Sub rptPOPUPGrnBatches_ItemDataBound(ByVal sender As Object, ByVal e As RepeaterItemEventArgs) Handles rptPOPUPGrnBatches.ItemDataBound
         If e.Item.ItemType <> ListItemType.Item AndAlso e.Item.ItemType <> ListItemType.AlternatingItem Then Return
         Dim batch As BatchListWithOtherCharges = CType(e.Item.DataItem, BatchListWithOtherCharges)
-        FillUnits(CType(e.Item.FindControl("ddlqtyunit"), DropDownList), batch.QtyUnit)
-        FillUnits(CType(e.Item.FindControl("ddlfreeqtyunit"), DropDownList), batch.FreeQtyUnit)
-        FillUnits(CType(e.Item.FindControl("ddlmrpqtyunit"), DropDownList), batch.MRPqtyUnit)
+        FillUnits(CType(e.Item.FindControl("ddlqtyunit"), DropDownList).Items, batch.QtyUnit)
+        FillUnits(CType(e.Item.FindControl("ddlfreeqtyunit"), DropDownList).Items, batch.FreeQtyUnit)
+        FillUnits(CType(e.Item.FindControl("ddlmrpqtyunit"), DropDownList).Items, batch.MRPqtyUnit)
     End Sub
 
-    Private Sub FillUnits(ByVal list As DropDownList, ByVal unit As String)
-        list.Items.Clear()
+    ''' <summary>
+    ''' The units B, P and N of a unit list, the given one selected. The entry row's lists need them too:
+    ''' Mono's HtmlSelect drops the items of its markup when its row is bound.
+    ''' </summary>
+    Private Sub FillUnits(ByVal items As ListItemCollection, ByVal unit As String)
+        items.Clear()
         For Each code As String In {"B", "P", "N"}
-            list.Items.Add(New ListItem(getUnitName(code), code) With {.Selected = code = If(unit, "N")})
-        Next
-    End Sub
-
-    ''' <summary>The unit lists of the entry row; Mono's HtmlSelect drops the items of its markup when its row is bound.</summary>
-    Private Sub FillUnits(ByVal list As HtmlSelect, ByVal unit As String)
-        list.Items.Clear()
-        For Each code As String In {"B", "P", "N"}
-            list.Items.Add(New ListItem(getUnitName(code), code) With {.Selected = code = If(unit, "N")})
+            items.Add(New ListItem(getUnitName(code), code) With {.Selected = code = If(unit, "N")})
         Next
     End Sub
 
@@ -844,9 +839,9 @@ Partial Public Class PharmacyStore_GRN
             batch.DisPer = ""
             batch.DisAmt = ""
         End If
-        FillUnits(CType(footer.FindControl("DRPFqtyUnit"), HtmlSelect), batch.QtyUnit)
-        FillUnits(CType(footer.FindControl("DRPFfreeQtyUnit"), HtmlSelect), batch.FreeQtyUnit)
-        FillUnits(CType(footer.FindControl("DRPFMRPqtyUnit"), HtmlSelect), batch.MRPqtyUnit)
+        FillUnits(CType(footer.FindControl("DRPFqtyUnit"), HtmlSelect).Items, batch.QtyUnit)
+        FillUnits(CType(footer.FindControl("DRPFfreeQtyUnit"), HtmlSelect).Items, batch.FreeQtyUnit)
+        FillUnits(CType(footer.FindControl("DRPFMRPqtyUnit"), HtmlSelect).Items, batch.MRPqtyUnit)
         SetValue(footer, "hidFitemSlno", If(EditingBatch() Is Nothing, "", batch.Slno))
         SetValue(footer, "chkFofferitem", If(batch.offeritem, "Y", "N"))
         For Each pair As String() In {
