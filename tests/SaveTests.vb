@@ -71,10 +71,13 @@ Public Class SaveTests
         Dim barcode As String = page.Column("hidBarcode").Single()
         Assert.Equal({"10"}, page.Column("txtqty"))
         page.Fields(page.Name("txtqty")) = "3"
+        Dim printerFile As String = Path.Combine(SiteFolder(), "App_Data", "labels.txt")
+        Dim printedBefore As Integer = If(File.Exists(printerFile), File.ReadAllLines(printerFile).Length, 0)
         page.Click(page.Buttons("btnBarCodePrint")(0), "Print")
         Assert.Equal({"3 labels sent to the label printer."}, page.Messages())
-        Dim labels As String() = File.ReadAllLines(Path.Combine(SiteFolder(), "App_Data", "labels.txt"))
-        Assert.Equal(3, labels.Count(Function(label) label.StartsWith(barcode & " | ")))
+        Dim labels As String() = File.ReadAllLines(printerFile).Skip(printedBefore).ToArray()
+        Assert.Equal(3, labels.Length)
+        Assert.All(labels, Sub(label) Assert.StartsWith(barcode & " | ", label))
 
         Dim number As String = page("txtDocNo")
         page.PostBack("btnPrint")
