@@ -1588,8 +1588,15 @@ Partial Public Class PharmacyStore_GRN
         Return False
     End Function
 
+    ''' <summary>A deleted GRN stays deleted: it is neither saved nor held again.</summary>
+    Private Function IsDeleted() As Boolean
+        If hdnGRNapproved.Value <> "C" Then Return False
+        ShowMessage("The GRN is deleted; it cannot be saved again.")
+        Return True
+    End Function
+
     Protected Sub BTNSave_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles BTNSave.ServerClick
-        If Not ReadyToSave() Then Return
+        If IsDeleted() OrElse Not ReadyToSave() Then Return
         Dim slno As Integer = SaveGrn("S")
         LoadGrn(slno)
         ShowMessage("GRN " & txtDocNo.Value & " saved.")
@@ -1597,6 +1604,7 @@ Partial Public Class PharmacyStore_GRN
 
     ''' <summary>Hold: the GRN is written as held, to be completed later from the held GRNs.</summary>
     Protected Sub IMGhold_Click(ByVal sender As Object, ByVal e As ImageClickEventArgs) Handles IMGhold.Click
+        If IsDeleted() Then Return
         If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" Then
             ShowMessage("Choose the supplier.")
             Return
@@ -1608,11 +1616,12 @@ Partial Public Class PharmacyStore_GRN
 
     ''' <summary>
     ''' Writes the GRN with its items, batches and charges, as held (H) or saved (S). A GRN opened again
-    ''' is written over; a saved one first gives back what it took from its orders.
+    ''' is written over; a saved one first gives back what it took from its orders. A batch that stays keeps its barcode.
     ''' </summary>
     Private Function SaveGrn(ByVal status As String) As Integer
         ShowTotals()
         Dim slno As Integer = CInt(ToDecimal(hdnPucSlNo.Value))
+        Dim barcodes As List(Of DataRow) = GetTable("SELECT IT_CODE, ITC_BATCHNO, PDN_BARCODE FROM GRNBATCH WHERE PUC_SLNO = @p0 ORDER BY PDN_SLNO", slno).Rows.Cast(Of DataRow)().ToList()
         Using connection As MySqlConnection = OpenConnection()
             Using transaction As MySqlTransaction = connection.BeginTransaction()
                 Dim header As Object() = {
@@ -1665,7 +1674,10 @@ Partial Public Class PharmacyStore_GRN
                             ToDecimal(batch.DisPer), ToDecimal(batch.DisAmt), ToDecimal(batch.PurTaxPer), ToDecimal(batch.CGSTratio), ToDecimal(batch.SGSTratio), ToDecimal(batch.CGSTrate),
                             ToDecimal(batch.SGSTrate), ToDecimal(batch.CGSTper), ToDecimal(batch.SGSTper), ToDecimal(batch.TaxAmt), ToDecimal(batch.BatchCess), ToDecimal(batch.OrgMRP),
                             ToDecimal(batch.MRP), batch.MRPqtyUnit, ToDecimal(batch.OtherChargesCalculated), ToDecimal(batch.CalculatedValue), CDec(batch.StockVal)))
-                        Execute(connection, transaction, "UPDATE GRNBATCH SET PDN_BARCODE = CONCAT(IT_CODE, LPAD(PDN_SLNO, 6, '0')) WHERE PDN_SLNO = @p0", batchSlno)
+                        Dim kept As DataRow = barcodes.FirstOrDefault(Function(row) CStr(row("IT_CODE")) = item.ItemCode AndAlso CStr(row("ITC_BATCHNO")) = If(batch.BatchNo, ""))
+                        barcodes.Remove(kept)
+                        Execute(connection, transaction, "UPDATE GRNBATCH SET PDN_BARCODE = COALESCE(@p1, CONCAT(IT_CODE, LPAD(PDN_SLNO, 6, '0'))) WHERE PDN_SLNO = @p0",
+                            batchSlno, If(kept Is Nothing, Nothing, kept("PDN_BARCODE")))
                         For Each charge As ItemWiseOtherCharges In If(batch.OtherChargesList, New List(Of ItemWiseOtherCharges))
                             Execute(connection, transaction, "INSERT INTO GRNCHARGE (PUC_SLNO, PDN_SLNO, CH_CODE, CHC_NAME, CHC_ALIAS, CHN_AMOUNT) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
                                 slno, batchSlno, charge.ChargesCode, charge.ChargesName, If(charge.ChargesAlias, ""), ToDecimal(charge.Amount))
@@ -1925,6 +1937,11 @@ Partial Public Class PharmacyStore_GRN
     Protected Sub BTNConvert_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles BTNConvert.ServerClick
         Dim grn As DataRow = SavedGrn()
         If grn Is Nothing Then Return
+        Dim issues As DataTable = GetTable("SELECT SI_NO FROM STOREISSUE WHERE PUC_SLNO = @p0", grn("PUC_SLNO"))
+        If issues.Rows.Count > 0 Then
+            ShowMessage("The GRN is already converted into direct store issue " & CStr(issues.Rows(0)("SI_NO")) & ".")
+            Return
+        End If
         hidPucSlno.Value = CStr(grn("PUC_SLNO"))
         ddlHospital.DataSource = If(CStr(ViewState("CentralHospital")) = "True",
             GetTable("SELECT MH_CODE, MHC_NAME FROM HOSPITAL ORDER BY MHC_NAME"),

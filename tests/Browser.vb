@@ -110,6 +110,14 @@ Public Class Browser
         Evaluate("$('.ui-autocomplete:visible li a').first().click()")
     End Sub
 
+    ''' <summary>One click of the mouse at the centre of the element, on whatever lies there.</summary>
+    Public Sub ClickAt(ByVal selector As String)
+        Dim centre As String() = Evaluate("(function (r) { return (r.left + r.width / 2) + ' ' + (r.top + r.height / 2); })($('" & selector & "')[0].getBoundingClientRect())").Split(" "c)
+        For Each kind As String In {"mousePressed", "mouseReleased"}
+            Send("Input.dispatchMouseEvent", New With {.type = kind, .x = Double.Parse(centre(0)), .y = Double.Parse(centre(1)), .button = "left", .clickCount = 1})
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         socket.Dispose()
         If Not chromium.HasExited Then chromium.Kill(True)

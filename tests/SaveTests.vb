@@ -48,6 +48,35 @@ Public Class SaveTests
         Assert.Equal("63.00", again.Text("LBLtotal"))
     End Sub
 
+    ''' <summary>In Chromium, one mouse click on Save writes one GRN.</summary>
+    <Fact>
+    Public Sub OneClickOnSaveSavesOnce()
+        Dim invoice As String = NewInvoice()
+        Dim slno As String
+        Using browser As New Browser()
+            browser.Open("")
+            browser.Choose("#txtSupplierName", "Med")
+            browser.Evaluate("$('#txtInvoiceNo').val('" & invoice & "'); $('#txtBillAmount').val('100')")
+            browser.Choose("[id$=_txtFitemName]", "Para")
+            browser.Evaluate("$('[id$=_BTNaddBatch]').click()")
+            browser.Settle()
+            browser.Evaluate("$('[id$=_txtFbatchNo]').val('S1'); $('[id$=_txtFexpDate]').val('31/12/2028'); $('[id$=_txtFqty]').val('10'); $('[id$=_txtFrate]').val('8.5')")
+            browser.Evaluate("$('#divBatchInfo [id$=_imgAdd]').click()")
+            browser.Settle()
+            browser.Evaluate("$('#BTNselectBatches').click()")
+            browser.Settle()
+            browser.ClickAt("#BTNSave")
+            browser.Settle()
+            browser.WaitFor("$('#txtDocNo').val() !== ''")
+            slno = browser.Evaluate("$('#hdnPucSlNo').val()")
+            Assert.Empty(browser.Errors)
+        End Using
+        Assert.Equal(invoice, GrnPage.Reopen(slno)("txtInvoiceNo"))
+        For Each neighbour As Integer In {CInt(slno) - 1, CInt(slno) + 1}
+            Assert.NotEqual(invoice, GrnPage.Reopen(neighbour.ToString())("txtInvoiceNo"))
+        Next
+    End Sub
+
     <Fact>
     Public Sub DeleteAsksForTheReason()
         Dim page As GrnPage = GrnPage.WithOneItem(NewInvoice())
@@ -57,18 +86,24 @@ Public Class SaveTests
         page("txtCancelReason") = "Wrong supplier"
         page.PostBack("btnOkCancel")
         Assert.Equal("Deleted: Wrong supplier", page.Text("lblCancel"))
+        page.PostBack("BTNSave")
+        Assert.Equal({"The GRN is deleted; it cannot be saved again."}, page.Messages())
         Assert.Equal("Deleted: Wrong supplier", GrnPage.Reopen(slno).Text("lblCancel"))
         page.PostBack("btnBarPrint")
         Assert.Equal({"Save the GRN first."}, page.Messages())
     End Sub
 
-    ''' <summary>Barcode labels go to the label printer's stand-in; the print view and the supplier's terms show.</summary>
+    ''' <summary>Barcode labels go to the label printer's stand-in and a batch saved again keeps its barcode; the print view and the supplier's terms show.</summary>
     <Fact>
     Public Sub BarcodesPrintAndSupplierTerms()
         Dim page As GrnPage = GrnPage.WithOneItem(NewInvoice())
-        Saved(page)
+        Dim slno As String = Saved(page)
         page.PostBack("btnBarPrint")
         Dim barcode As String = page.Column("hidBarcode").Single()
+        Dim reopened As GrnPage = GrnPage.Reopen(slno)
+        Saved(reopened)
+        reopened.PostBack("btnBarPrint")
+        Assert.Equal(barcode, reopened.Column("hidBarcode").Single())
         Assert.Equal({"10"}, page.Column("txtqty"))
         page.Fields(page.Name("txtqty")) = "3"
         Dim printerFile As String = Path.Combine(SiteFolder(), "App_Data", "labels.txt")
@@ -116,7 +151,9 @@ Public Class SaveTests
         Assert.Equal({"Enter who receives the goods."}, page.Messages())
         page("txtReceivedBy") = "Beena"
         page.Click("BtsSaveDirectStoreIssue", "Save")
-        Assert.Matches("^Direct store issue \d+ saved\.$", page.Messages().Single())
+        Dim number As String = Regex.Match(page.Messages().Single(), "^Direct store issue (\d+) saved\.$").Groups(1).Value
         Assert.DoesNotContain("id=""DivDIrectIssue""", page.Html)
+        page.PostBack("BTNConvert")
+        Assert.Equal({"The GRN is already converted into direct store issue " & number & "."}, page.Messages())
     End Sub
 End Class

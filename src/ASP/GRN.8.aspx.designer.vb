@@ -76,6 +76,7 @@ Partial Public Class pharmacystore_grn_aspx
     Private Function __BuildControlBTNSave() As HtmlButton
         Dim ctrl As HtmlButton = New HtmlButton()
         Me.BTNSave = ctrl
+        CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
         ctrl.ID = "BTNSave"
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "padding: 5px; height: 30px;margin-top: 3px; float: right;margin-right: 0.5em;")
