@@ -70,6 +70,42 @@ Public Class PageTests
         End Using
     End Sub
 
+    ''' <summary>What lies wrongly in a box of the page: the box outside the window, and each control that a click at its centre misses.</summary>
+    Private Const Unreachable As String = "(function (box) { var r = box.getBoundingClientRect(), wrong = [];" &
+        " if (r.left < 0 || r.top < 0 || r.right > innerWidth || r.bottom > innerHeight) wrong.push(box.id + ' outside the window');" &
+        " $(box).find('input:not([type=hidden]), select, textarea, img').filter(':visible').each(function () {" &
+        " this.scrollIntoView({ block: 'nearest', inline: 'nearest' }); var c = this.getBoundingClientRect();" &
+        " var hit = document.elementFromPoint(c.left + c.width / 2, c.top + c.height / 2); if (!hit || !this.contains(hit)) wrong.push(this.id); });" &
+        " return wrong.join(' '); })"
+
+    ''' <summary>In Chromium at 1920x1080, every control of the item table with three rows, and of the popups of From PO and held GRN, takes a click.</summary>
+    <Fact>
+    Public Sub ItemTableAndPopupsTakeClicks()
+        GrnPage.WithOneItem("HOLD-" & Guid.NewGuid().ToString("N").Substring(0, 8)).ClickImage("IMGhold")
+        Using browser As New Browser()
+            browser.Send("Emulation.setDeviceMetricsOverride", New With {.width = 1920, .height = 1080, .deviceScaleFactor = 1, .mobile = False})
+            browser.Open("")
+            browser.Choose("#txtSupplierName", "Med")
+            For Each item As String In {"Para", "Amox", "Oral"}
+                browser.Choose("[id$=_txtFitemName]", item)
+                browser.Evaluate("$('#divGrnItems [id$=_imgAdd]').click()")
+                browser.Settle()
+            Next
+            Assert.Equal(3, CInt(browser.Evaluate("$('[id$=_ImgBtnAddBatch]').length")))
+            Assert.Equal("", browser.Evaluate(Unreachable & "($('#divGrnItems')[0])"))
+            browser.Evaluate("$('#BTNfrmPO').click()")
+            browser.Settle()
+            browser.Evaluate("$('input.chkPO').first().click(); $('#BTNloadPurchaseOrder').click()")
+            browser.Settle()
+            Assert.Equal("", browser.Evaluate(Unreachable & "($('#divPOList')[0])"))
+            browser.Open("")
+            browser.Evaluate("$('#BTNfrmHeldGRN').click()")
+            browser.Settle()
+            Assert.Equal("", browser.Evaluate(Unreachable & "($('#divHeldGRN')[0])"))
+            Assert.Empty(browser.Errors)
+        End Using
+    End Sub
+
     ''' <summary>Opened with editmode, the page's script asks for the saved GRN it names.</summary>
     <Fact>
     Public Sub EditModeOpensTheSavedGrn()
