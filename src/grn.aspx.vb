@@ -280,6 +280,7 @@ Partial Public Class PharmacyStore_GRN
         btnTc.Disabled = hidSupplierCode.Value = ""
         ' A removed attribute does not outlive the request, so the disabled state is set on every one.
         BTNConvert.Disabled = hdnGRNapproved.Value <> "S"
+        ShowTotals()
         lblCGSTmain.Text = If(chkGstInterState.Checked, "IGST", "CGST")
     End Sub
 
@@ -521,7 +522,7 @@ Partial Public Class PharmacyStore_GRN
     ''' Adds the item of the footer as a row, or puts it back in place of the row that was being changed.
     ''' </summary>
     Private Function AddItemRow(ByVal footer As RepeaterItem) As GrnItems
-        If GetValue(footer, "txtFitemName") = "" OrElse GetValue(footer, "hidFitemCode") = "" Then
+        If GetValue(footer, "txtFitemName") = "" OrElse GetValue(footer, "hidFitemCode") = "" OrElse GetValue(footer, "txtFitemName") <> GetValue(footer, "hidFitemName") Then
             ShowMessage("Choose the item.")
             Return Nothing
         End If
@@ -1067,6 +1068,10 @@ Partial Public Class PharmacyStore_GRN
             batch.StockVal = CDbl(ToDecimal(batch.CalculatedValue) + If(value > 0, stockCharges * ToDecimal(batch.CalculatedValue) / value, 0D))
         Next
         Dim first As Decimal = amountTotal + tax + cess + batchCharges + common
+        ' A cash discount given in percent is worked out again on a total that has changed.
+        If txtCashDicountPer.Value.Trim() <> "" AndAlso Amount(first) <> hidLBLtotalFirst.Value Then
+            txtCashDicountAmount.Value = Amount(first * ToDecimal(txtCashDicountPer.Value) / 100D)
+        End If
         Dim beforeRound As Decimal = first - ToDecimal(txtCashDicountAmount.Value)
         LBLamount.Text = Amount(amountTotal)
         LBLtax.Text = Amount(tax)
@@ -1436,12 +1441,13 @@ Partial Public Class PharmacyStore_GRN
             Return
         End If
         For Each row As RepeaterItem In rows
-            Dim order As DataRow = GetTable("SELECT D.POI_RATE, D.POI_BALQTY, P.PO_NO, P.POD_DATE FROM PURCHASEORDERITEM D JOIN PURCHASEORDER P ON P.POC_SLNO = D.POC_SLNO " &
+            Dim order As DataRow = GetTable("SELECT D.POI_RATE, D.POI_BALQTY, D.ITC_PURTYPE, P.PO_NO, P.POD_DATE FROM PURCHASEORDERITEM D JOIN PURCHASEORDER P ON P.POC_SLNO = D.POC_SLNO " &
                 "WHERE D.POC_SLNO = @p0 AND D.IT_CODE = @p1", GetValue(row, "hidPOCSLNO"), GetValue(row, "hidITCODE")).Rows(0)
-            Dim item As GrnItems = ItemFromMaster(GetValue(row, "hidITCODE"), "P", "PO", GetValue(row, "hidPOCSLNO"), CStr(order("PO_NO")), order("POD_DATE"))
+            Dim kind As String = CStr(order("ITC_PURTYPE"))
+            Dim item As GrnItems = ItemFromMaster(GetValue(row, "hidITCODE"), kind, GetpurTypeText(kind), GetValue(row, "hidPOCSLNO"), CStr(order("PO_NO")), order("POD_DATE"))
             Dim batch As BatchListWithOtherCharges = NewBatchFor(item)
             batch.Slno = "1"
-            batch.PdcType = "P"
+            batch.PdcType = kind
             batch.Qty = Number(CDec(order("POI_BALQTY")))
             batch.PoQty = batch.Qty
             batch.PoQtyUnit = "N"
@@ -1565,7 +1571,7 @@ Partial Public Class PharmacyStore_GRN
     Private Function ReadyToSave() As Boolean
         Dim message As String = Nothing
         Dim items As List(Of GrnItems) = GrnItemList.Where(Function(item) Not item.IsRemoved).ToList()
-        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" Then
+        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" OrElse txtSupplierName.Value.Trim() <> hidSupplierName.Value.Trim() Then
             message = "Choose the supplier."
         ElseIf txtInvoiceNo.Value.Trim() = "" Then
             message = "Enter the invoice number."
@@ -1605,7 +1611,7 @@ Partial Public Class PharmacyStore_GRN
     ''' <summary>Hold: the GRN is written as held, to be completed later from the held GRNs.</summary>
     Protected Sub IMGhold_Click(ByVal sender As Object, ByVal e As ImageClickEventArgs) Handles IMGhold.Click
         If IsDeleted() Then Return
-        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" Then
+        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" OrElse txtSupplierName.Value.Trim() <> hidSupplierName.Value.Trim() Then
             ShowMessage("Choose the supplier.")
             Return
         End If
@@ -1651,7 +1657,7 @@ Partial Public Class PharmacyStore_GRN
                     line += 1
                     Dim received As Decimal = item.BatchList.Sum(Function(batch) ToDecimal(batch.ActualQty))
                     Dim taken As Decimal = 0D
-                    If status = "S" AndAlso item.TypeCode = "P" Then
+                    If status = "S" AndAlso (item.TypeCode = "P" OrElse item.TypeCode = "W") Then
                         Dim balance As Object = Execute(connection, transaction, "SELECT POI_BALQTY FROM PURCHASEORDERITEM WHERE POC_SLNO = @p0 AND IT_CODE = @p1", item.DocNo, item.ItemCode)
                         taken = Math.Min(received, If(balance Is Nothing, 0D, CDec(balance)))
                         Execute(connection, transaction, "UPDATE PURCHASEORDERITEM SET POI_BALQTY = POI_BALQTY - @p0 WHERE POC_SLNO = @p1 AND IT_CODE = @p2", taken, item.DocNo, item.ItemCode)
@@ -1699,7 +1705,7 @@ Partial Public Class PharmacyStore_GRN
     Private Shared Sub GiveBackOrders(ByVal connection As MySqlConnection, ByVal transaction As MySqlTransaction, ByVal slno As Integer)
         If CStr(Execute(connection, transaction, "SELECT PUC_STATUS FROM GRN WHERE PUC_SLNO = @p0", slno)) <> "S" Then Return
         Execute(connection, transaction, "UPDATE PURCHASEORDERITEM D JOIN GRNITEM I ON I.ITC_DOCNO = D.POC_SLNO AND I.IT_CODE = D.IT_CODE " &
-            "SET D.POI_BALQTY = D.POI_BALQTY + I.ITN_ORDERQTY WHERE I.PUC_SLNO = @p0 AND I.ITC_DOCTYPE = 'P'", slno)
+            "SET D.POI_BALQTY = D.POI_BALQTY + I.ITN_ORDERQTY WHERE I.PUC_SLNO = @p0 AND I.ITC_DOCTYPE IN ('P', 'W')", slno)
         Execute(connection, transaction, "UPDATE TEMPGRN G JOIN GRNITEM I ON I.ITC_DOCNO = G.GRC_SLNO SET G.GRC_STATUS = 'P' WHERE I.PUC_SLNO = @p0 AND I.ITC_DOCTYPE = 'T'", slno)
     End Sub
 
@@ -1735,15 +1741,13 @@ Partial Public Class PharmacyStore_GRN
         txtBillAmount.Value = Amount(CDec(header("PUN_BILLAMOUNT")))
         chkCess.Checked = CStr(header("PUC_CESS")) = "Y"
         chkGstInterState.Checked = CStr(header("PUC_IGST")) = "Y"
-        txtCashDicountPer.Value = Number(CDec(header("PUN_CASHDISPER")))
-        txtCashDicountAmount.Value = Amount(CDec(header("PUN_CASHDISAMT")))
         lblCancel.InnerText = If(CStr(header("PUC_STATUS")) = "C", "Deleted: " & CStr(header("PUC_CANCELREASON")), "")
         hdnGRNapproved.Value = CStr(header("PUC_STATUS"))
 
         Dim items As New Dictionary(Of Integer, GrnItems)
         For Each row As DataRow In GetTable("SELECT * FROM GRNITEM WHERE PUC_SLNO = @p0 ORDER BY ITN_LINE", slno).Rows
             Dim item As GrnItems = ItemFromMaster(row("IT_CODE"), CStr(row("ITC_DOCTYPE")), "", CStr(row("ITC_DOCNO")), CStr(row("ITC_DOCSHOWNO")), row("ITD_DOCDT"))
-            item.TypeName = If(item.TypeCode = "P", "PO", If(item.TypeCode = "T", "Temp. GRN", "Direct"))
+            item.TypeName = If(item.TypeCode = "P" OrElse item.TypeCode = "W", GetpurTypeText(item.TypeCode), If(item.TypeCode = "T", "Temp. GRN", "Direct"))
             item.IsSaved = True
             GrnItemList.Add(item)
             items(CInt(row("PUI_SLNO"))) = item
@@ -1803,6 +1807,9 @@ Partial Public Class PharmacyStore_GRN
             UpdateItemTotals(item)
         Next
         BindGrnItems()
+        ' The cash discount as saved, on the total it was saved with.
+        txtCashDicountPer.Value = Number(CDec(header("PUN_CASHDISPER")))
+        txtCashDicountAmount.Value = Amount(CDec(header("PUN_CASHDISAMT")))
         ShowEnteredBatches("")
     End Sub
 

@@ -49,6 +49,23 @@ Public Class ChargeTests
         Assert.Equal("100.00|12.00|3.00|115.00|0.00", Totals(page))
     End Sub
 
+    ''' <summary>The total keeps the cash discount over a postback; given in percent, its amount follows the total.</summary>
+    <Fact>
+    Public Sub CashDiscountStaysInTheTotal()
+        Dim page As GrnPage = GrnPage.WithOneItem("CD-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Assert.Equal("95.20", page("hidLBLtotalFirst"))
+        page("txtCashDicountPer") = "10"
+        page("txtCashDicountAmount") = "9.52"
+        page("hdnslno") = "1"
+        page.Click("btnshowbatch")
+        Assert.Equal("86.00", page.Text("LBLtotal"))
+        page.ClickImage(page.Buttons("ImgBtnAddBatch")(0))
+        page.AddBatch("CD2", "N", "10", "8.5")
+        page.PostBack("BTNselectBatches")
+        Assert.Equal("19.04", page("txtCashDicountAmount"))
+        Assert.Equal("171.00", page.Text("LBLtotal"))
+    End Sub
+
     ''' <summary>A common charge goes over two items, then a 10% discount to each item; over 100% is refused.</summary>
     <Fact>
     Public Sub CommonChargesAndDiscountForEachItem()

@@ -36,6 +36,14 @@ Public Class DocumentTests
         page.Fields("DynList") = "rdoWO"
         page.PostBack("rdoWO")
         Assert.Equal({"5003"}, page.Column("hidPONUM"))
+        Dim workOrder As GrnPage = New GrnPage().WithSupplier("Med")
+        workOrder.Fields("DynList") = "rdoWO"
+        workOrder.Click("BTNfrmPO")
+        Tick(workOrder, "hidPONUM", "hidpoSelect", "5003")
+        workOrder.Click("BTNloadPurchaseOrder", "Select")
+        Tick(workOrder, "hidITCDESC", "hidPOitemSelect", "Surgical Gloves Medium")
+        workOrder.Click("BTNloadPOList", "Select")
+        Assert.Equal({"W|WO"}, workOrder.Column("hidTypeCode").Zip(workOrder.Column("hidTypeName"), Function(code, name) code & "|" & name))
 
         Dim before As Dictionary(Of String, String) = Pending(page, "5001")
         Tick(page, "hidITCDESC", "hidPOitemSelect", "Paracetamol 500mg Tablet")

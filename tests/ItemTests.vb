@@ -67,6 +67,11 @@ Public Class ItemTests
         page("hidFitemCode") = ""
         page.ClickImage(page.Buttons("imgAdd")(0))
         Assert.Equal({"Choose the item."}, page.Messages())
+        page.AddItem("Para")
+        page.ClickImage(page.Buttons("ImageButton1")(0))
+        page("txtFitemName") = "Amoxicillin 250mg Capsule"
+        page.ClickImage(page.Buttons("imgAdd")(0))
+        Assert.Equal({"Choose the item."}, page.Messages())
     End Sub
 
     ''' <summary>The GST inter-state and cess boxes work every batch's tax out again; the batch reset clears the entry row.</summary>

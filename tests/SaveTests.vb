@@ -23,6 +23,10 @@ Public Class SaveTests
         page("txtInvoiceNo") = ""
         page.PostBack("BTNSave")
         Assert.Equal({"Enter the invoice number."}, page.Messages())
+        page("txtSupplierName") = "Kerala Drug House"
+        page.PostBack("BTNSave")
+        Assert.Equal({"Choose the supplier."}, page.Messages())
+        page.ChooseSupplier("Med")
         page("txtInvoiceNo") = NewInvoice()
         Dim slno As String = Saved(page)
         Dim number As String = page("txtDocNo")
