@@ -945,7 +945,24 @@ Partial Public Class PharmacyStore_GRN
             ShowMessage("Enter the expiry date as dd/MM/yyyy.")
             Return
         End If
-        If ToDecimal(GetValue(footer, "txtFqty")) <= 0 AndAlso ToDecimal(GetValue(footer, "txtFfreeQty")) <= 0 Then
+        Dim earliest As Date = Date.Today.AddDays(CInt(ToDecimal(hidExpiryGrace.Value)))
+        If expiry <> "" AndAlso hidItemExpiry.Value = "Y" AndAlso CDate(ToDate(expiry)) < earliest Then
+            ShowMessage("The batch expires too soon: its expiry date must be " & DateText(earliest) & " or later.")
+            Return
+        End If
+        ' Quantities keep the decimal places the store allows, rounded to them where it says so.
+        Dim qty As String = GetValue(footer, "txtFqty")
+        Dim freeQty As String = GetValue(footer, "txtFfreeQty")
+        Dim qtyPlaces As Integer = Places(hidGrnQtyDecimal, 0)
+        If Math.Round(ToDecimal(qty), qtyPlaces) <> ToDecimal(qty) OrElse Math.Round(ToDecimal(freeQty), qtyPlaces) <> ToDecimal(freeQty) Then
+            If hidQuantityRound.Value <> "Y" Then
+                ShowMessage("Enter the quantities with no more than " & qtyPlaces & " decimal places.")
+                Return
+            End If
+            qty = Number(Math.Round(ToDecimal(qty), qtyPlaces, MidpointRounding.AwayFromZero))
+            freeQty = Number(Math.Round(ToDecimal(freeQty), qtyPlaces, MidpointRounding.AwayFromZero))
+        End If
+        If ToDecimal(qty) <= 0 AndAlso ToDecimal(freeQty) <= 0 Then
             ShowMessage("Enter the quantity.")
             Return
         End If
@@ -958,6 +975,15 @@ Partial Public Class PharmacyStore_GRN
             Return
         End If
         Dim batch As BatchListWithOtherCharges = EditingBatch()
+        If hidPOValidation.Value = "Y" AndAlso (item.TypeCode = "P" OrElse item.TypeCode = "W") Then
+            Dim received As Decimal = PopupBatches.Where(Function(row) row IsNot batch).Sum(Function(row) ToDecimal(row.ActualQty)) +
+                InNumbers(ToDecimal(qty), GetValue(footer, "DRPFqtyUnit"), StripPackOf(item))
+            Dim pending As Decimal = PendingOnOrder(item)
+            If received > pending Then
+                ShowMessage("The batches of " & item.ItemName & " come to " & Number(received) & ", more than the " & Number(pending) & " pending on the order.")
+                Return
+            End If
+        End If
         If batch Is Nothing Then
             batch = NewBatchFor(item)
             batch.Slno = NextSlno(PopupBatches.Select(Function(row) row.Slno))
@@ -970,9 +996,9 @@ Partial Public Class PharmacyStore_GRN
         batch.ExpDate = expiry
         batch.offeritem = GetValue(footer, "chkFofferitem") = "Y"
         batch.QtyUnit = GetValue(footer, "DRPFqtyUnit")
-        batch.Qty = GetValue(footer, "txtFqty")
+        batch.Qty = qty
         batch.FreeQtyUnit = GetValue(footer, "DRPFfreeQtyUnit")
-        batch.FreeQty = GetValue(footer, "txtFfreeQty")
+        batch.FreeQty = freeQty
         batch.Rate = GetValue(footer, "txtFrate")
         batch.DisPer = GetValue(footer, "txtFdisPer")
         batch.DisAmt = GetValue(footer, "txtFdisAmt")
@@ -984,6 +1010,14 @@ Partial Public Class PharmacyStore_GRN
         EntryCharges = Nothing
         BindPopupBatches()
     End Sub
+
+    ''' <summary>The quantity of an order's item still to come: its balance, with what this GRN took from it when saved.</summary>
+    Private Function PendingOnOrder(ByVal item As GrnItems) As Decimal
+        Dim table As DataTable = GetTable("SELECT D.POI_BALQTY + COALESCE((SELECT SUM(I.ITN_ORDERQTY) FROM GRNITEM I JOIN GRN G ON G.PUC_SLNO = I.PUC_SLNO " &
+            "WHERE I.PUC_SLNO = @p2 AND G.PUC_STATUS = 'S' AND I.ITC_DOCTYPE IN ('P', 'W') AND I.ITC_DOCNO = D.POC_SLNO AND I.IT_CODE = D.IT_CODE), 0) " &
+            "FROM PURCHASEORDERITEM D WHERE D.POC_SLNO = @p0 AND D.IT_CODE = @p1", item.DocNo, item.ItemCode, CInt(ToDecimal(hdnPucSlNo.Value)))
+        Return If(table.Rows.Count = 0, 0D, CDec(table.Rows(0)(0)))
+    End Function
 
     ''' <summary>"Add Batch": stores the popup's batches on the item and closes the popup.</summary>
     Protected Sub BTNselectBatches_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles BTNselectBatches.ServerClick

@@ -54,15 +54,20 @@ Public Class DocumentTests
 
         page("txtInvoiceNo") = "PO-" & Guid.NewGuid().ToString("N").Substring(0, 8)
         page("txtBillAmount") = "100"
+        Dim balance As Decimal = CDec(before("Paracetamol 500mg Tablet"))
         page.ClickImage(page.Buttons("ImgBtnAddBatch")(0))
+        page.AddBatch("PO2", "N", "1", "8.5")
+        Assert.Equal({"The batches of Paracetamol 500mg Tablet come to " & (balance + 1D).ToString("0.##") & ", more than the " & balance.ToString("0.##") & " pending on the order."}, page.Messages())
         page.Fields(page.Name("txtbatch")) = "PO1"
         page.Fields(page.Name("txtexpdate")) = "31/12/2028"
         page.Fields(page.Name("txtqty")) = "2"
+        page.AddBatch("PO2", "N", "3", "8.5")
+        Assert.Empty(page.Messages())
         page.PostBack("BTNselectBatches")
         page.PostBack("BTNSave")
         Assert.Single(page.Messages())
         Dim after As Dictionary(Of String, String) = Pending(New GrnPage().WithSupplier("Med"), "5001")
-        Assert.Equal(CDec(before("Paracetamol 500mg Tablet")) - 2D, CDec(after("Paracetamol 500mg Tablet")))
+        Assert.Equal(balance - 5D, CDec(after("Paracetamol 500mg Tablet")))
     End Sub
 
     ''' <summary>A temporary GRN loads its batches as rows of type T; a held GRN loads whole and saving completes it.</summary>

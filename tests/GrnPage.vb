@@ -161,9 +161,9 @@ Public Class GrnPage
     End Sub
 
     ''' <summary>Fills the batch entry row of the open batch popup and adds the batch.</summary>
-    Public Sub AddBatch(ByVal batchNo As String, ByVal unit As String, ByVal quantity As String, ByVal rate As String, Optional ByVal discountPercent As String = "", Optional ByVal freeQuantity As String = "")
+    Public Sub AddBatch(ByVal batchNo As String, ByVal unit As String, ByVal quantity As String, ByVal rate As String, Optional ByVal discountPercent As String = "", Optional ByVal freeQuantity As String = "", Optional ByVal expiry As String = "31/12/2028")
         Me("txtFbatchNo") = batchNo
-        Me("txtFexpDate") = "31/12/2028"
+        Me("txtFexpDate") = expiry
         Me("DRPFqtyUnit") = unit
         Me("txtFqty") = quantity
         Me("txtFfreeQty") = freeQuantity

@@ -52,6 +52,24 @@ Public Class ItemTests
         Assert.Equal({"100"}, page.Column("HidActualQty"))
     End Sub
 
+    ''' <summary>With the settings as shipped, a batch expires 30 days from today or later and its quantities are whole, rounded where QuantityRound is Y.</summary>
+    <Fact>
+    Public Sub BatchEntryFollowsTheSettings()
+        Dim page As New GrnPage()
+        page.ChooseSupplier("Med")
+        page.AddItem("Para")
+        page.ClickImage(page.Buttons("ImgBtnAddBatch")(0))
+        Dim earliest As String = Date.Today.AddDays(30).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+        page.AddBatch("X1", "N", "10", "8.5", expiry:=Date.Today.AddDays(29).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
+        Assert.Equal({"The batch expires too soon: its expiry date must be " & earliest & " or later."}, page.Messages())
+        page.AddBatch("X1", "N", "2.5", "8.5", expiry:=earliest)
+        Assert.Equal({"Enter the quantities with no more than 0 decimal places."}, page.Messages())
+        page("hidQuantityRound") = "Y"
+        page.AddBatch("X1", "N", "2.5", "8.5", freeQuantity:="1.4", expiry:=earliest)
+        Assert.Empty(page.Messages())
+        Assert.Equal({"3|1"}, page.Column("txtqty").Zip(page.Column("txtfreeqty"), Function(qty, free) qty & "|" & free))
+    End Sub
+
     <Fact>
     Public Sub EditedRowComesBackInPlace()
         Dim page As New GrnPage()
