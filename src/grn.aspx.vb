@@ -1601,11 +1601,16 @@ Partial Public Class PharmacyStore_GRN
 
     ' ---------- saving, holding and opening a GRN ----------
 
+    ''' <summary>A supplier picked from the list, its name in the box as picked.</summary>
+    Private Function SupplierChosen() As Boolean
+        Return hidSupplierCode.Value <> "" AndAlso txtSupplierName.Value.Trim() <> "" AndAlso txtSupplierName.Value.Trim() = hidSupplierName.Value.Trim()
+    End Function
+
     ''' <summary>The header fields the page marks Mandatory, and rows with their batches, before a save.</summary>
     Private Function ReadyToSave() As Boolean
         Dim message As String = Nothing
         Dim items As List(Of GrnItems) = GrnItemList.Where(Function(item) Not item.IsRemoved).ToList()
-        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" OrElse txtSupplierName.Value.Trim() <> hidSupplierName.Value.Trim() Then
+        If Not SupplierChosen() Then
             message = "Choose the supplier."
         ElseIf txtInvoiceNo.Value.Trim() = "" Then
             message = "Enter the invoice number."
@@ -1645,7 +1650,7 @@ Partial Public Class PharmacyStore_GRN
     ''' <summary>Hold: the GRN is written as held, to be completed later from the held GRNs.</summary>
     Protected Sub IMGhold_Click(ByVal sender As Object, ByVal e As ImageClickEventArgs) Handles IMGhold.Click
         If IsDeleted() Then Return
-        If hidSupplierCode.Value = "" OrElse txtSupplierName.Value.Trim() = "" OrElse txtSupplierName.Value.Trim() <> hidSupplierName.Value.Trim() Then
+        If Not SupplierChosen() Then
             ShowMessage("Choose the supplier.")
             Return
         End If
