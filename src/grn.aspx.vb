@@ -406,8 +406,8 @@ Partial Public Class PharmacyStore_GRN
     Private Shared Function GetTable(ByVal sql As String, ByVal ParamArray values As Object()) As DataTable
         Using connection As MySqlConnection = OpenConnection()
             Dim table As New DataTable()
-            Using reader As MySqlDataReader = NewCommand(connection, Nothing, sql, values).ExecuteReader()
-                table.Load(reader)
+            Using adapter As New MySqlDataAdapter(NewCommand(connection, Nothing, sql, values))
+                adapter.Fill(table)
             End Using
             Return table
         End Using

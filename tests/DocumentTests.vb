@@ -70,6 +70,14 @@ Public Class DocumentTests
         Assert.Equal(balance - 5D, CDec(after("Paracetamol 500mg Tablet")))
     End Sub
 
+    ''' <summary>One ticked order lists every one of its pending items, not one row per order.</summary>
+    <Fact>
+    Public Sub OneOrderListsAllItsPendingItems()
+        Dim items As Dictionary(Of String, String) = Pending(New GrnPage().WithSupplier("Med"), "5001")
+        Assert.Contains("Paracetamol 500mg Tablet", items.Keys)
+        Assert.Contains("Amoxicillin 250mg Capsule", items.Keys)
+    End Sub
+
     ''' <summary>A temporary GRN loads its batches as rows of type T; a held GRN loads whole and saving completes it.</summary>
     <Fact>
     Public Sub FromTemporaryAndHeldGrn()
