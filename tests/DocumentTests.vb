@@ -117,5 +117,13 @@ Public Class DocumentTests
         page.Click("btnForOfferItems")
         Assert.Contains("id=""divOfferItems""", page.Html)
         Assert.Matches("<td style=""width: 10%;"">\s*B" & invoice.GetHashCode().ToString("X") & "\s*</td>", page.Html)
+
+        Dim undated As GrnPage = GrnPage.WithOneItem(invoice & "U", "Oral", "2")
+        undated.ClickImage(undated.Buttons("ImgBtnAddBatch")(0))
+        undated.Fields(undated.Name("txtexpdate")) = ""
+        undated.PostBack("BTNselectBatches")
+        undated.PostBack("BTNSave")
+        undated.Click("btnForOfferItems")
+        Assert.Matches("<td style=""width: 10%;"">\s*B" & (invoice & "U").GetHashCode().ToString("X") & "\s*</td>\s*<td[^>]*>\s*</td>", undated.Html)
     End Sub
 End Class

@@ -293,12 +293,12 @@ Partial Public Class pharmacystore_grn_aspx
         __ctrl.SetDataBoundString(1, Convert.ToString(Eval("ITC_ALIAS"), System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(2, Convert.ToString(StrConv(CStr(Eval("ITC_DESC")), VbStrConv.ProperCase), System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(3, Convert.ToString(IIf(Not IsDBNull(Eval("ITC_BATCHNO")), Eval("ITC_BATCHNO"), ""), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(4, Convert.ToString(IIf(Not IsDBNull(Eval("ITD_EXPDATE")), New GenFunction().GetDateString(CDate(Eval("ITD_EXPDATE")), "dd/MM/yyyy"), ""), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(5, Convert.ToString(IIf(Not IsDBNull(Eval("PDN_FREE")), FormatNumber(Eval("PDN_FREE"), CInt(hidTotalDecimal.Value), , , TriState.False), "0.00"), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(6, Convert.ToString(IIf(Not IsDBNull(Eval("PDN_RATE")), FormatNumber(Eval("PDN_RATE"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(7, Convert.ToString(IIf(Not IsDBNull(Eval("PDN_TAXAMT")), FormatNumber(Eval("PDN_TAXAMT"), CInt(hidTotalDecimal.Value), , , TriState.False), "0.00"), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(8, Convert.ToString(IIf(Not IsDBNull(Eval("ITN_ORIGINALMRP")), FormatNumber(Eval("ITN_ORIGINALMRP"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
-        __ctrl.SetDataBoundString(9, Convert.ToString(IIf(Not IsDBNull(Eval("ITN_MRP")), FormatNumber(Eval("ITN_MRP"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(4, Convert.ToString(If(Not IsDBNull(Eval("ITD_EXPDATE")), New GenFunction().GetDateString(CDate(Eval("ITD_EXPDATE")), "dd/MM/yyyy"), ""), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(5, Convert.ToString(If(Not IsDBNull(Eval("PDN_FREE")), FormatNumber(Eval("PDN_FREE"), CInt(hidTotalDecimal.Value), , , TriState.False), "0.00"), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(6, Convert.ToString(If(Not IsDBNull(Eval("PDN_RATE")), FormatNumber(Eval("PDN_RATE"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(7, Convert.ToString(If(Not IsDBNull(Eval("PDN_TAXAMT")), FormatNumber(Eval("PDN_TAXAMT"), CInt(hidTotalDecimal.Value), , , TriState.False), "0.00"), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(8, Convert.ToString(If(Not IsDBNull(Eval("ITN_ORIGINALMRP")), FormatNumber(Eval("ITN_ORIGINALMRP"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(9, Convert.ToString(If(Not IsDBNull(Eval("ITN_MRP")), FormatNumber(Eval("ITN_MRP"), CInt(hidAmtDecimal.Value), , , TriState.False), "0.0000"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
